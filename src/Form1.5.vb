@@ -1,7 +1,6 @@
 Partial Public Class Form1
 		Inherits System.Windows.Forms.Form
 
-		Public Delegate Sub DelegateForm(ByVal name As String)
 
 		''' <summary>
 		''' Only an exact, case-sensitive match enables GroupBox参数; any other entry disables it
