@@ -1,6 +1,10 @@
 Partial Class Form1
     Inherits System.Windows.Forms.Form
 
+    'PLACEHOLDER: InitializeComponent is written by the designer-part work
+    Private Sub InitializeComponent()
+    End Sub
+
     Friend WithEvents MenuStrip1 As System.Windows.Forms.MenuStrip
     Friend WithEvents 文件FToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents 编辑PToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
