@@ -19,6 +19,8 @@ Module Radio
     Declare Function tcgetattr Lib "libc" (ByVal fd As Integer, ByVal t As Byte()) As Integer
     Declare Sub cfmakeraw Lib "libc" (ByVal t As Byte())
     Declare Function tcsetattr Lib "libc" (ByVal fd As Integer, ByVal action As Integer, ByVal t As Byte()) As Integer
+    Declare Function tcflush Lib "libc" (ByVal fd As Integer, ByVal queue As Integer) As Integer
+    Declare Function close Lib "libc" (ByVal fd As Integer) As Integer
     Declare Function symlink Lib "libc" (ByVal target As String, ByVal link As String) As Integer
     Declare Function unlink Lib "libc" (ByVal path As String) As Integer
 
@@ -27,6 +29,7 @@ Module Radio
     Dim memFile As String
     Dim mem(1023) As Byte
     Dim master As Integer
+    Dim slaveName As String
 
     Sub Main(ByVal args As String())
         memFile = args(0)
@@ -39,11 +42,12 @@ Module Radio
 
         master = posix_openpt(O_RDWR Or O_NOCTTY)
         grantpt(master) : unlockpt(master)
-        Dim slaveName = Marshal.PtrToStringAnsi(ptsname(master))
-        ' Kept open so the line stays up while the program closes and reopens the port.
+        slaveName = Marshal.PtrToStringAnsi(ptsname(master))
+        ' Raw line: binary frames pass unchanged.
         Dim slave = open(slaveName, O_RDWR Or O_NOCTTY)
         Dim t(63) As Byte
         tcgetattr(slave, t) : cfmakeraw(t) : tcsetattr(slave, 0, t)
+        close(slave)
         unlink(link)
         If symlink(slaveName, link) <> 0 Then Throw New IOException("cannot link " & link)
         Console.WriteLine("radio on " & link & " (" & slaveName & "), memory " & memFile)
@@ -61,7 +65,12 @@ Module Radio
         Dim chunk(1023) As Byte
         Do
             Dim n = CInt(read(master, chunk, New IntPtr(chunk.Length)))
-            If n <= 0 Then Thread.Sleep(50) : Continue Do
+            If n <= 0 Then
+                ' Nobody has the port open: like a closed serial port, it keeps nothing sent to it.
+                Dim slave = open(slaveName, O_RDWR Or O_NOCTTY)
+                tcflush(slave, 0) : close(slave)
+                Thread.Sleep(20) : Continue Do
+            End If
             buf.AddRange(chunk.Take(n))
             Do While buf.Count >= 4
                 Dim offset = buf(1) * 256 + buf(2), count = CInt(buf(3))
