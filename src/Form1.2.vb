@@ -453,16 +453,19 @@ Partial Public Class Form1
         SerialPort1.PortName = COMToolStripMenuItem.ComboBox.Text.ToString
     End Sub
 
-#Region "侧键2框架绘制"
-    Private Sub GroupBox侧键2_Paint(sender As Object, e As PaintEventArgs) Handles GroupBox侧键2.Paint
-        e.Graphics.DrawString(GroupBox侧键2.Text, GroupBox侧键2.Font, Brushes.Black, 6, 0)            '写GroupBox标题的文字.
+#Region "分组框架绘制"
+    Private Sub GroupBox侧键2_Paint(sender As Object, e As PaintEventArgs) Handles GroupBox1.Paint, GroupBox2.Paint, GroupBoxDTMF.Paint, GroupBox侧键.Paint, GroupBox侧键1.Paint, GroupBox侧键2.Paint
+        Dim box As GroupBox = sender
+        ' The box's own frame and title are cleared first, so the title is not drawn twice.
+        e.Graphics.Clear(box.BackColor)
+        e.Graphics.DrawString(box.Text, box.Font, Brushes.Black, 6, 0)            '写GroupBox标题的文字.
         e.Graphics.DrawLine(Pens.Black, 1, 7, 8, 7)                                            '从开始写标题的左边划一条线到标题起始处.
         ' The top line starts 8 pixels past the measured title width, which leaves a gap for the
         ' title text.
-        e.Graphics.DrawLine(Pens.Black, e.Graphics.MeasureString(GroupBox侧键2.Text, GroupBox侧键2.Font).Width + 8, 7, GroupBox侧键2.Width - 2, 7)    '从标题的末尾处划一条线到GroupBox的右边.
-        e.Graphics.DrawLine(Pens.Black, 1, 7, 1, GroupBox侧键2.Height - 2)              '从开始写标题左边下落到GroupBox底边的左端.
-        e.Graphics.DrawLine(Pens.Black, 1, GroupBox侧键2.Height - 2, GroupBox侧键2.Width - 2, GroupBox侧键2.Height - 2)   '从左下角画到右下角.
-        e.Graphics.DrawLine(Pens.Black, GroupBox侧键2.Width - 2, 7, GroupBox侧键2.Width - 2, GroupBox侧键2.Height - 2)   '从右上角7的高度画到右下角GroupBox高度-2的地方.
+        e.Graphics.DrawLine(Pens.Black, e.Graphics.MeasureString(box.Text, box.Font).Width + 8, 7, box.Width - 2, 7)    '从标题的末尾处划一条线到GroupBox的右边.
+        e.Graphics.DrawLine(Pens.Black, 1, 7, 1, box.Height - 2)              '从开始写标题左边下落到GroupBox底边的左端.
+        e.Graphics.DrawLine(Pens.Black, 1, box.Height - 2, box.Width - 2, box.Height - 2)   '从左下角画到右下角.
+        e.Graphics.DrawLine(Pens.Black, box.Width - 2, 7, box.Width - 2, box.Height - 2)   '从右上角7的高度画到右下角GroupBox高度-2的地方.
     End Sub
 #End Region
 

@@ -358,6 +358,9 @@ Partial Public Class Form1
         InitializeComponent()
 
         ' 在 InitializeComponent() 调用之后添加任何初始化。
+        ' The option lists are filled here, because Form1_Load selects their items before its own
+        ' Language_rs call.
+        Language_rs()
 
     End Sub
 
