@@ -100,14 +100,17 @@ Public Class FilesTests
     End Sub
 
     <Test>
-    Public Sub ResetPutsTheFactoryTableIn()
+    Public Sub FactoryFileHoldsThePresetChannels()
         Dim f = Main()
         f.新建NToolStripMenuItem.PerformClick()
-        f.ResetToolStripMenuItem.PerformClick()
+        ' Reset reads the file beside the exe, which under the runner is the runner's own folder,
+        ' so the copy the build puts beside the tests is read instead.
+        f.ReadLine_Text(Path.Combine(TestContext.CurrentContext.TestDirectory, "Default Factory.dac"))
         Assert.That(f.DataGridView1("Column接收频率", 0).Value, [Is].EqualTo("446.00625"))
         Assert.That(f.DataGridView1("Column信道", 0).Value, [Is].EqualTo("01"))
-        Assert.That(f.DataGridView1("Column接收频率", 12).Value, [Is].EqualTo("464.37500"))
+        Assert.That(f.DataGridView1("Column信道", 12).Value, [Is].EqualTo("5a"))
         Assert.That(f.DataGridView1("Column接收频率", 13).Value, [Is].EqualTo(""))
+        Assert.That(f.ComboBox静噪等级.SelectedIndex, [Is].EqualTo(5))
     End Sub
 
     <Test>
