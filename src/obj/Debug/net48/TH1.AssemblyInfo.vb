@@ -18,7 +18,7 @@ Imports System.Reflection
  Assembly: System.Reflection.AssemblyDescriptionAttribute("Programs the channels and options of a handheld two-way radio over a serial cable"& _ 
     "."),  _
  Assembly: System.Reflection.AssemblyFileVersionAttribute("1.0.0.0"),  _
- Assembly: System.Reflection.AssemblyInformationalVersionAttribute("1.0.0+1f672d210a4d59bcd61663387eab163741d4ee87"),  _
+ Assembly: System.Reflection.AssemblyInformationalVersionAttribute("1.0.0+65e3f525e41287907db7e0683d60603b80c568e5"),  _
  Assembly: System.Reflection.AssemblyProductAttribute("TH1"),  _
  Assembly: System.Reflection.AssemblyTitleAttribute("TH1"),  _
  Assembly: System.Reflection.AssemblyVersionAttribute("1.0.0.0"),  _
