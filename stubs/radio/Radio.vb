@@ -1,7 +1,8 @@
 ' Usage: mono stubs/radio/bin/Debug/net48/Radio.exe MEMORY-FILE [PORT-LINK, default /dev/ttyUSB0]
-' Stands in for the handheld radio at the end of the serial cable: a pseudo-terminal whose slave end
-' is linked to PORT-LINK, answering the program's read frames (82 page address count) and write
-' frames (87 page address count data) from its 1024-byte memory, kept in MEMORY-FILE.
+' Stands in for the handheld radio at the end of the serial cable: a pseudo-terminal whose slave
+' end is linked to PORT-LINK, answering the program's read frames (82 = "R", page, address, count)
+' and write frames (87 = "W", page, address, count, data) from its 1024-byte memory, kept in
+' MEMORY-FILE (all FF when it doesn't exist yet). One line printed per frame answered.
 Imports System.IO
 Imports System.Runtime.InteropServices
 Imports System.Threading
@@ -74,12 +75,12 @@ Module Radio
             buf.AddRange(chunk.Take(n))
             Do While buf.Count >= 4
                 Dim offset = buf(1) * 256 + buf(2), count = CInt(buf(3))
-                If buf(0) = &H82 Then
+                If buf(0) = 82 Then
                     Dim answer = buf.Take(4).Concat(mem.Skip(offset).Take(count)).ToArray()
                     write(master, answer, New IntPtr(answer.Length))
                     Console.WriteLine("read  page {0} address {1} count {2}", buf(1), buf(2), count)
                     buf.RemoveRange(0, 4)
-                ElseIf buf(0) = &H87 Then
+                ElseIf buf(0) = 87 Then
                     If buf.Count < 4 + count Then Exit Do
                     buf.CopyTo(4, mem, offset, count)
                     File.WriteAllBytes(memFile, mem)
