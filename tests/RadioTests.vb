@@ -42,6 +42,8 @@ Public Class RadioTests
         f.COMToolStripMenuItem.ComboBox.Items.Clear()
         f.GetSerialPortNames()
         f.COMToolStripMenuItem.ComboBox.SelectedItem = Port
+        ' Other tests leave half-filled rows behind.
+        For i = 0 To 15 : f.Channel_Nop(i) : Next
         publicva.F_Debugging = False
     End Sub
 
