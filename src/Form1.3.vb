@@ -281,7 +281,8 @@ Partial Public Class Form1
                     End Select
                     RSR232_OverTime_Exit()
                 Else
-                    SerialPort1.DiscardNull = True
+                    ' DiscardNull is not set: Mono's SerialPort throws NotImplementedException for
+                    ' it, and dropping 0 bytes would corrupt the channel data anyway.
                     If SerialPort1.IsOpen Then
                         ' This runs on the UI thread, so the form stalls for the 500 ms before the
                         ' port closes.
