@@ -49,12 +49,12 @@ Public Class RadioTests
 
     <TearDown>
     Public Sub StopRadio()
-        Main().RSR232_Exit()
-        publicva.F_Debugging = False
         ' SIGTERM lets the radio remove its link.
         Process.Start("kill", "-TERM " & radio.Id).WaitForExit()
         radio.WaitForExit(5000)
         File.Delete(memFile)
+        publicva.F_Debugging = False
+        Main().RSR232_Exit()
     End Sub
 
     ''' <summary>Runs the dialog's Button1 and waits until the transfer has ended.</summary>
