@@ -202,4 +202,28 @@ Public Class RadioTests
         f.Channel_Data_Write()
         Assert.That(New ArraySegment(Of Byte)(b, 64, 16), Has.All.EqualTo(&HFF))
     End Sub
+
+    ''' <summary>A radio that never answers: every listed port is tried, then the interruption message.</summary>
+    <Test>
+    Public Sub SilentRadioEndsInTheInterruptionMessageAfterEveryPort()
+        Dim f = Main()
+        Process.Start("kill", "-STOP " & radio.Id).WaitForExit()
+        Dim 标题 As String = Nothing
+        Dim 关闭 As New Timer With {.Interval = 100}
+        AddHandler 关闭.Tick, Sub()
+                                For Each 窗体 As Form In Application.OpenForms
+                                    If 窗体.GetType().Name = "MessageBoxForm" Then 标题 = 窗体.Text : 窗体.Close() : Exit For
+                                Next
+                            End Sub
+        关闭.Start()
+        Try
+            Read()
+        Finally
+            关闭.Stop()
+            Process.Start("kill", "-CONT " & radio.Id).WaitForExit()
+        End Try
+        Assert.That(标题, [Is].EqualTo(publicva.Type))
+        Assert.That(publicva.COM_Count, [Is].EqualTo(f.COMToolStripMenuItem.ComboBox.Items.Count + 1))
+        Assert.That(f.SerialPort1.IsOpen Or TH_1.My.MyProject.Forms.读频提示框.Visible, [Is].False)
+    End Sub
 End Class
