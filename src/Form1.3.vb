@@ -372,8 +372,6 @@ Partial Public Class Form1
         Thread.CurrentThread.CurrentUICulture = New CultureInfo("zh-CHS")
         Language_rs()
         ReadLine_Text("信道表")
-        ' Mono repaints no column header when its HeaderText changes.
-        DataGridView1.Invalidate()
     End Sub
 
     Private Sub ToolStripLabel2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripLabel2.Click
@@ -381,7 +379,6 @@ Partial Public Class Form1
         Thread.CurrentThread.CurrentUICulture = New CultureInfo("en")
         Language_rs()
         ReadLine_Text("信道表")
-        DataGridView1.Invalidate()
     End Sub
 
     Private Sub ToolStripLabel繁_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripLabel繁.Click
@@ -389,7 +386,6 @@ Partial Public Class Form1
         Thread.CurrentThread.CurrentUICulture = New CultureInfo("zh-CHT")
         Language_rs()
         ReadLine_Text("信道表")
-        DataGridView1.Invalidate()
     End Sub
 
     ''' <summary>

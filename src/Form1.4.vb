@@ -1823,6 +1823,8 @@ Partial Public Class Form1
             Case "zh-CHT"
                 Me.DataGridView1.TopLeftHeaderCell.Value = "信道"
         End Select
+        ' Mono repaints no column header when its HeaderText changes.
+        Me.DataGridView1.Invalidate()
         ' The manager is replaced before the dialogs are touched because they reuse key names that
         ' Form1's resources also hold, such as "Button1" and "$this". Looking those up through
         ' Form1's manager would push Form1's own button and form properties, texts and sizes
