@@ -95,7 +95,7 @@ Partial Public Class Form1
 				' channel through Channel_Nop and ends the scan.
 				For i = 0 To CHANNELNUMBEL - 1
 					If "" <> DataGridView1.Item("Column接收频率", i).Value Then
-						dblTmp = DataGridView1.Item("Column接收频率", i).Value * 1000000
+						dblTmp = DataGridView1.Item("Column接收频率", i).Value * 100000
 						If dblTmp > MaxFreq Or dblTmp < MinFreq Then
 							For j As Int32 = 0 To CHANNELNUMBEL - 1
 								Channel_Nop(j)
