@@ -425,10 +425,10 @@ Partial Public Class Form1
 
 
     ''' <summary>
-    ''' The port list is rescanned on every click. The earlier index is kept only while the current
-    ''' text is still found, otherwise the first port is chosen.
+    ''' The port list is rescanned on every click and whenever the list is opened. The earlier
+    ''' index is kept only while the current text is still found, otherwise the first port is chosen.
     ''' </summary>
-    Private Sub COMToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles COMToolStripMenuItem.Click
+    Private Sub COMToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles COMToolStripMenuItem.Click, COMToolStripMenuItem.DropDown
         Dim Index As Integer
         Index = COMToolStripMenuItem.ComboBox.SelectedIndex
         COMToolStripMenuItem.ComboBox.Items.Clear()
