@@ -2,7 +2,7 @@
 ' Stands in for the handheld radio at the end of the serial cable: a pseudo-terminal whose slave
 ' end is linked to PORT-LINK, answering the program's read frames (82 = "R", page, address, count)
 ' and write frames (87 = "W", page, address, count, data) from its 1024-byte memory, kept in
-' MEMORY-FILE (all FF when it doesn't exist yet). One line printed per frame answered.
+' MEMORY-FILE (a factory-fresh radio when it doesn't exist yet). One line printed per frame answered.
 Imports System.IO
 Imports System.Runtime.InteropServices
 Imports System.Threading
@@ -38,7 +38,13 @@ Module Radio
         If File.Exists(memFile) Then
             mem = File.ReadAllBytes(memFile)
         Else
+            ' A radio fresh from the factory: no channels and no PTT ID digits (FF), no serial number
+            ' (0), the options as Type_Option_Reset sets them, a 12.8 MHz crystal, 45 MHz IF, 2.5 V.
             For i = 0 To 1023 : mem(i) = &HFF : Next
+            Array.Copy(New Byte() {0, 0, 5, 1, 1, 2, 1, 1, 0, 4}, 0, mem, 928, 10)
+            Array.Copy(New Byte() {&H1B, 5, 3, 3, 3, &H41, 0, &H11, &H22, 4, 7, 7, 0}, 0, mem, 960, 13)
+            Array.Clear(mem, &H3B0, 16)
+            Array.Copy(New Byte() {0, &H13, &H88, 0, 4, &H50, 0, 0, 0, 0, &H80, &H80}, 0, mem, 992, 12)
         End If
 
         master = posix_openpt(O_RDWR Or O_NOCTTY)
