@@ -70,13 +70,13 @@ Partial Public Class Form1
         ''检测可用COM
         GetSerialPortNames()
         ''设置默认COM索引
-        COMToolStripMenuItem.ComboBox.SelectedIndex = 0
+        If COMToolStripMenuItem.ComboBox.Items.Count > 0 Then COMToolStripMenuItem.ComboBox.SelectedIndex = 0
         '写入状态栏文本
         publicva.COM_Count = 0
         '读取列表索引
         publicva.COM_SelectIndex = COMToolStripMenuItem.ComboBox.SelectedIndex
         ''写入已连接的接口名
-        SerialPort1.PortName = COMToolStripMenuItem.ComboBox.Text
+        If COMToolStripMenuItem.ComboBox.Items.Count > 0 Then SerialPort1.PortName = COMToolStripMenuItem.ComboBox.Text
         ''写入已连接的接口名到状态栏
         ToolStripStatusLabel端口.Text = COMToolStripMenuItem.ComboBox.Text
 
@@ -384,6 +384,8 @@ Partial Public Class Form1
             Dim tb As New DataGridViewTextBoxEditingControl
             tb = DirectCast(e.Control, DataGridViewTextBoxEditingControl)
             tb = DirectCast(e.Control, DataGridViewTextBoxEditingControl)
+            ' The grid reuses its editing control, so the handler is removed before it is added again.
+            RemoveHandler tb.KeyPress, AddressOf Cells_KeyPress
             AddHandler tb.KeyPress, AddressOf Cells_KeyPress
         End If
     End Sub
@@ -425,17 +427,19 @@ Partial Public Class Form1
 
 
     ''' <summary>
-    ''' The port list is rescanned on every click and whenever the list is opened. The earlier
-    ''' index is kept only while the current text is still found, otherwise the first port is chosen.
+    ''' The port list is rescanned on every click and whenever the list is opened. The chosen port
+    ''' stays chosen, at its new index, while it is still listed; otherwise the first port, if any,
+    ''' is chosen.
     ''' </summary>
     Private Sub COMToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles COMToolStripMenuItem.Click, COMToolStripMenuItem.DropDown
         Dim Index As Integer
-        Index = COMToolStripMenuItem.ComboBox.SelectedIndex
+        Dim PortName As String = COMToolStripMenuItem.ComboBox.Text
         COMToolStripMenuItem.ComboBox.Items.Clear()
         GetSerialPortNames()
+        Index = COMToolStripMenuItem.ComboBox.FindStringExact(PortName)
 
-        If -1 = COMToolStripMenuItem.ComboBox.FindString(COMToolStripMenuItem.ComboBox.Text) Then
-            COMToolStripMenuItem.ComboBox.SelectedIndex = 0
+        If -1 = Index Then
+            If COMToolStripMenuItem.ComboBox.Items.Count > 0 Then COMToolStripMenuItem.ComboBox.SelectedIndex = 0
         Else
             COMToolStripMenuItem.ComboBox.SelectedIndex = Index
         End If
@@ -449,8 +453,9 @@ Partial Public Class Form1
     ''' </summary>
     Private Sub COMToolStripMenuItem_MouseLeave(sender As Object, e As EventArgs) Handles COMToolStripMenuItem.MouseLeave
         ToolStripStatusLabel端口.Text = COMToolStripMenuItem.ComboBox.Text
-        ' SerialPort throws if PortName is changed while the port is open.
-        SerialPort1.PortName = COMToolStripMenuItem.ComboBox.Text.ToString
+        ' SerialPort throws if PortName is changed while the port is open, or set to an empty name
+        ' (no port listed).
+        If "" <> COMToolStripMenuItem.ComboBox.Text Then SerialPort1.PortName = COMToolStripMenuItem.ComboBox.Text.ToString
     End Sub
 
 #Region "分组框架绘制"

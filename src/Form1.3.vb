@@ -189,12 +189,16 @@ Partial Public Class Form1
                             CheckBox拒绝紧急报警.Checked = True
                         End If
 
-                        ' The two-bit field at bits 4-5 maps values 2 and 3 to the same index 2.
-                        If 3 = ((Channel_Data_Byte(960) >> 4) And (Bit0 Or Bit1)) Then
-                            ComboBox语音报号.SelectedIndex = 2
-                        Else
-                            ComboBox语音报号.SelectedIndex = ((Channel_Data_Byte(960) >> 4) And (Bit0 Or Bit1))
-                        End If
+                        ' The two-bit field at bits 4-5 maps values 2 and 3 to the same index 2,
+                        ' which the 2-entry list lacks, so the list then keeps its selection.
+                        Try
+                            If 3 = ((Channel_Data_Byte(960) >> 4) And (Bit0 Or Bit1)) Then
+                                ComboBox语音报号.SelectedIndex = 2
+                            Else
+                                ComboBox语音报号.SelectedIndex = ((Channel_Data_Byte(960) >> 4) And (Bit0 Or Bit1))
+                            End If
+                        Catch ex As Exception
+                        End Try
 
                         ' Bit 0 of byte 972 decides whether bits 6-7 of byte 960 are used. When it
                         ' is clear, index 4 is shown.
@@ -204,7 +208,11 @@ Partial Public Class Form1
                             ComboBox紧急呼叫开关.SelectedIndex = 4
                         End If
 
-                        ComboBox静噪等级.SelectedIndex = Channel_Data_Byte(961)
+                        ' A byte beyond the list, such as an unprogrammed FF, keeps the selection.
+                        Try
+                            ComboBox静噪等级.SelectedIndex = Channel_Data_Byte(961)
+                        Catch ex As Exception
+                        End Try
 
                         Try
                             ComboBox监听.SelectedIndex = Channel_Data_Byte(962)
@@ -213,7 +221,10 @@ Partial Public Class Form1
                             ComboBox监听.SelectedIndex = 3
                         End Try
 
-                        ComboBox超时禁发.SelectedIndex = Channel_Data_Byte(963)
+                        Try
+                            ComboBox超时禁发.SelectedIndex = Channel_Data_Byte(963)
+                        Catch ex As Exception
+                        End Try
 
                         Try
                             ComboBox声控延时时间.SelectedIndex = Channel_Data_Byte(964) - 1
@@ -302,7 +313,12 @@ Partial Public Class Form1
                     ' The timeout is reset before the next port opens, so this port gets the full
                     ' delay.
                     RSR232Time = RSR232_DELAY
-                    SerialPort1.Open()
+                    ' A busy or missing port stays closed, sends nothing, and is left when
+                    ' RSR232Time runs out.
+                    Try
+                        SerialPort1.Open()
+                    Catch ex As Exception
+                    End Try
                     rsr232_Send_Fist()
                 End If
             Else

@@ -71,7 +71,7 @@ Partial Public Class Form1
 
     ''' <summary>
     ''' 发送当前页和地址的帧: 读频 4 字节 82,页,地址,个数; 写频再跟上个数个数据。
-    ''' 页和地址只在收到应答后才推进, 所以在状态 0 下这就是第一帧。
+    ''' 页和地址只在收到应答后才推进, 所以在状态 0 下这就是第一帧。Timer1 换到打不开的端口时不发。
     ''' </summary>
     Public Sub rsr232_Send_Fist()
         Dim 长度 As Integer = 4
@@ -83,7 +83,7 @@ Partial Public Class Form1
             Array.Copy(Channel_Data_Byte, RSR232Page * 256 + RSR232Add, Rsr232SendBuffe, 4, RSR232ByteJS)
             长度 += RSR232ByteJS
         End If
-        SerialPort1.Write(Rsr232SendBuffe, 0, 长度)
+        If SerialPort1.IsOpen Then SerialPort1.Write(Rsr232SendBuffe, 0, 长度)
     End Sub
 
     ' 接收线程: 不阻塞在 Read 上(关串口叫不醒它), 只在有字节时读。Timer1 换端口时串口会关了再开, 其间的异常只是跳过。

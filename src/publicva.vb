@@ -45,7 +45,7 @@ Module publicva
 	Public RX_Alert_Time As Byte() = {0, 3, 5, 10, 20, 30, 60, 120, 240, 255}
 
 	Public COM_Count As UInt32 = 0
-	Public COM_SelectIndex As UInt32 = 0
+	Public COM_SelectIndex As Integer = 0 ' -1 while the port list is empty
 
 	Public F_Debugging As Boolean = False
 

@@ -31,7 +31,11 @@ Public Class RadioTests
         For i = &H3D0 To &H3DF : image(i) = &HFF : Next
         Array.Copy(New Byte() {1, 2, 10, 14, 15}, 0, image, &H3D0, 5)
         Array.Copy(New Byte() {0, &H13, &H88, 0, &H45, 0, 0, 0, 0, 1, 64, 128}, 0, image, 992, 12)
+        Connect()
+    End Sub
 
+    ''' <summary>Starts the radio on a memory file holding the image, and chooses its port.</summary>
+    Private Sub Connect()
         memFile = Path.GetTempFileName()
         File.WriteAllBytes(memFile, image)
         If File.Exists(Port) Then File.Delete(Port)
@@ -55,6 +59,16 @@ Public Class RadioTests
         File.Delete(memFile)
         publicva.F_Debugging = False
         Main().RSR232_Exit()
+    End Sub
+
+    ''' <summary>The list is rescanned when opened: the chosen port stays chosen when a port before it has gone.</summary>
+    <Test>
+    Public Sub RescanKeepsTheChosenPort()
+        Dim 列表 = Main().COMToolStripMenuItem.ComboBox
+        列表.Items.Insert(0, "/dev/ttyUSB9")
+        列表.SelectedItem = Port
+        Main().COMToolStripMenuItem.PerformClick()
+        Assert.That(列表.Text, [Is].EqualTo(Port))
     End Sub
 
     ''' <summary>Runs the dialog's Button1 and waits until the transfer has ended.</summary>
@@ -100,6 +114,20 @@ Public Class RadioTests
         Assert.That(f.TextBoxPTTID码.Text, Does.StartWith("12A*#"))
         Assert.That(f.TextBox电子串号.Text, Does.StartWith("TH1-SN-000012345"))
         Assert.That(f.SerialPort1.IsOpen, [Is].False)
+    End Sub
+
+    ''' <summary>Unprogrammed (FF) voice, squelch, time-out and emergency bytes leave those lists as they were; the options after them still show.</summary>
+    <Test>
+    Public Sub ReadOfUnprogrammedOptionsShowsTheOthers()
+        StopRadio()
+        image(960) = &HFF : image(961) = &HFF : image(963) = &HFF : image(972) = &HFF
+        Connect()
+        Dim f = Main()
+        f.ComboBox紧急呼叫开关.SelectedIndex = 0 : f.ComboBox监听.SelectedIndex = 0 : f.ComboBox侧键1短按.SelectedIndex = 0
+        Read()
+        Assert.That(f.ComboBox紧急呼叫开关.SelectedIndex, [Is].EqualTo(3))
+        Assert.That(f.ComboBox监听.SelectedIndex, [Is].EqualTo(1))
+        Assert.That(f.ComboBox侧键1短按.SelectedIndex, [Is].EqualTo(2))
     End Sub
 
     <Test>
@@ -208,6 +236,8 @@ Public Class RadioTests
     Public Sub SilentRadioEndsInTheInterruptionMessageAfterEveryPort()
         Dim f = Main()
         Process.Start("kill", "-STOP " & radio.Id).WaitForExit()
+        ' A listed port that has gone can't be opened, and the search goes on past it.
+        f.COMToolStripMenuItem.ComboBox.Items.Add("/dev/ttyUSB9")
         Dim 标题 As String = Nothing
         Dim 关闭 As New Timer With {.Interval = 100}
         AddHandler 关闭.Tick, Sub()
