@@ -43,7 +43,7 @@ Partial Public Class Form1
 
     Private Sub Form1_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ' The grid row count fixes how many channels the table holds.
-        Me.DataGridView1.RowCount = CHANNELNUMBEL
+        Me.DataGridView1.RowCount = CHANNELNUMBER
         Dim language As String
 
         language = publicva.Language
@@ -100,7 +100,7 @@ Partial Public Class Form1
 
 
     '按下回车后修整数据
-    Public Sub Input_Freq_culi(Rx_or_Tx_freq As String)
+    Public Sub Input_Freq_Process(Rx_or_Tx_freq As String)
         Dim rowNumber, RXorTX_Int As Integer
         Dim freq As String
         Dim mod_5K As Integer
@@ -155,10 +155,10 @@ Partial Public Class Form1
             If mod_5K > 1000 Then
                 RX_or_TX_int = RX_or_TX_int + 1
             End If
-            Dim seiling50K As Integer = RX_or_TX_int * 500
+            Dim ceiling5K As Integer = RX_or_TX_int * 500
             '取离整625.00000和500.00000的 最近值
-            If Math.Abs(ceiling625K - RXorTX_Int) > Math.Abs(seiling50K - RXorTX_Int) Then
-                RXorTX_Int = seiling50K
+            If Math.Abs(ceiling625K - RXorTX_Int) > Math.Abs(ceiling5K - RXorTX_Int) Then
+                RXorTX_Int = ceiling5K
             Else
                 RXorTX_Int = ceiling625K
             End If
@@ -261,8 +261,8 @@ Partial Public Class Form1
     Private Sub DataGridView1_CellEndEdit(sender As Object, e As DataGridViewCellEventArgs) Handles DataGridView1.CellEndEdit
         Dim rowNumber As Integer
         Dim columnNumber As Integer
-        Dim RSS_X As Integer
-        Dim RSS_cannel As Integer
+        Dim i As Integer
+        Dim itemIndex As Integer
         Dim F_CLR As Boolean
 
         rowNumber = DataGridView1.CurrentCell.RowIndex
@@ -277,7 +277,7 @@ Partial Public Class Form1
 
         Select Case columnNumber
             Case 0
-                Input_Freq_culi("Column接收频率")
+                Input_Freq_Process("Column接收频率")
                 ' If a valid receive frequency has no transmit frequency yet, the row gets
                 ' defaults with transmit equal to receive. If the frequency is invalid, the whole
                 ' row is cleared.
@@ -297,9 +297,9 @@ Partial Public Class Form1
                 If F_Freq = True Then
                     ' ChannelFreqTbl entries 0 to 12 map to Column信道 items 1 to 13. Item 0 means
                     ' the frequency matches no preset.
-                    For RSS_X = 0 To 12
-                        If DataGridView1("Column接收频率", rowNumber).Value = publicva.ChannelFreqTbl(RSS_X) Then
-                            DataGridView1("Column信道", rowNumber).Value = Column信道.Items(RSS_X + 1)
+                    For i = 0 To 12
+                        If DataGridView1("Column接收频率", rowNumber).Value = publicva.ChannelFreqTbl(i) Then
+                            DataGridView1("Column信道", rowNumber).Value = Column信道.Items(i + 1)
                             Exit Sub
                         End If
                     Next
@@ -308,7 +308,7 @@ Partial Public Class Form1
                     DataGridView1("Column信道", rowNumber).Value = Column信道.Items(0)
                 End If
             Case 1
-                Input_Freq_culi("Column发射频率")
+                Input_Freq_Process("Column发射频率")
             Case 2
                 ' If the encode tone is still the first item, it follows the decode tone.
                 If Column亚音频编码.Items(0) = DataGridView1("Column亚音频编码", rowNumber).Value Then
@@ -317,11 +317,11 @@ Partial Public Class Form1
                 If Column亚音频解码.Items(0) <> DataGridView1("Column亚音频解码", rowNumber).Value Then
 
                     ' CTCSSTBL entries 0 to 37 map to Column信令 items 1 to 38.
-                    For RSS_X = 0 To 37
+                    For i = 0 To 37
                         ' Tones are compared as formatted text, e.g. 67 becomes "67.0" and 88.5
                         ' stays "88.5", so the combo items must use this same format.
-                        If DataGridView1("Column亚音频解码", rowNumber).Value = String.Format("{0:###.0}", publicva.CTCSSTBL(RSS_X)) Then
-                            DataGridView1("Column信令", rowNumber).Value = Column信令.Items(RSS_X + 1)
+                        If DataGridView1("Column亚音频解码", rowNumber).Value = String.Format("{0:###.0}", publicva.CTCSSTBL(i)) Then
+                            DataGridView1("Column信令", rowNumber).Value = Column信令.Items(i + 1)
                             Exit Sub
                         End If
                     Next
@@ -329,36 +329,36 @@ Partial Public Class Form1
                 DataGridView1("Column信令", rowNumber).Value = DataGridView1("Column亚音频解码", rowNumber).Value
             Case 4
                 Try
-                    RSS_cannel = Column信道.Items.IndexOf(DataGridView1("Column信道", rowNumber).Value)
+                    itemIndex = Column信道.Items.IndexOf(DataGridView1("Column信道", rowNumber).Value)
 
                 Catch ex As Exception
-                    RSS_cannel = 0
+                    itemIndex = 0
                 End Try
 
                 ' Choosing the first channel item empties the row. Any other item loads its preset
                 ' into receive, and also into transmit when one is already set.
-                If RSS_cannel = 0 Then
+                If itemIndex = 0 Then
                     Channel_Nop(rowNumber)
                 ElseIf "" = DataGridView1("Column发射频率", rowNumber).Value.ToString Then
 
-                    DataGridView1("Column接收频率", rowNumber).Value = String.Format("{0:000.00000}", publicva.ChannelFreqTbl(RSS_cannel - 1))
+                    DataGridView1("Column接收频率", rowNumber).Value = String.Format("{0:000.00000}", publicva.ChannelFreqTbl(itemIndex - 1))
                     Channel_Reset()
                 Else
-                    DataGridView1("Column接收频率", rowNumber).Value = String.Format("{0:000.00000}", publicva.ChannelFreqTbl(RSS_cannel - 1))
+                    DataGridView1("Column接收频率", rowNumber).Value = String.Format("{0:000.00000}", publicva.ChannelFreqTbl(itemIndex - 1))
 
-                    DataGridView1("Column发射频率", rowNumber).Value = String.Format("{0:000.00000}", publicva.ChannelFreqTbl(RSS_cannel - 1))
+                    DataGridView1("Column发射频率", rowNumber).Value = String.Format("{0:000.00000}", publicva.ChannelFreqTbl(itemIndex - 1))
 
                 End If
             Case 5
-                RSS_cannel = Column信令.Items.IndexOf(DataGridView1("Column信令", rowNumber).Value)
+                itemIndex = Column信令.Items.IndexOf(DataGridView1("Column信令", rowNumber).Value)
                 ' Item 0 and items past 38 are copied as text into both tone columns. Items 1 to
                 ' 38 take the matching CTCSS tone.
-                If RSS_cannel = 0 Then
+                If itemIndex = 0 Then
                     DataGridView1("Column亚音频编码", rowNumber).Value = DataGridView1("Column信令", rowNumber).Value
                     DataGridView1("Column亚音频解码", rowNumber).Value = DataGridView1("Column信令", rowNumber).Value
-                ElseIf RSS_cannel < 39 Then
-                    DataGridView1("Column亚音频编码", rowNumber).Value = String.Format("{0:###.0}", publicva.CTCSSTBL(RSS_cannel - 1))
-                    DataGridView1("Column亚音频解码", rowNumber).Value = String.Format("{0:###.0}", publicva.CTCSSTBL(RSS_cannel - 1))
+                ElseIf itemIndex < 39 Then
+                    DataGridView1("Column亚音频编码", rowNumber).Value = String.Format("{0:###.0}", publicva.CTCSSTBL(itemIndex - 1))
+                    DataGridView1("Column亚音频解码", rowNumber).Value = String.Format("{0:###.0}", publicva.CTCSSTBL(itemIndex - 1))
                 Else
                     DataGridView1("Column亚音频编码", rowNumber).Value = DataGridView1("Column信令", rowNumber).Value
                     DataGridView1("Column亚音频解码", rowNumber).Value = DataGridView1("Column信令", rowNumber).Value
@@ -459,7 +459,7 @@ Partial Public Class Form1
     End Sub
 
 #Region "分组框架绘制"
-    Private Sub GroupBox侧键2_Paint(sender As Object, e As PaintEventArgs) Handles GroupBox1.Paint, GroupBox2.Paint, GroupBoxDTMF.Paint, GroupBox侧键.Paint, GroupBox侧键1.Paint, GroupBox侧键2.Paint
+    Private Sub GroupBox_Paint(sender As Object, e As PaintEventArgs) Handles GroupBox1.Paint, GroupBox2.Paint, GroupBoxDTMF.Paint, GroupBox侧键.Paint, GroupBox侧键1.Paint, GroupBox侧键2.Paint
         Dim box As GroupBox = sender
         ' The box's own frame and title are cleared first, so the title is not drawn twice.
         e.Graphics.Clear(box.BackColor)

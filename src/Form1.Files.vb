@@ -29,7 +29,7 @@ Partial Public Class Form1
     ''' </summary>
     Public Sub WriteLine_Text(ByVal path As String)
         Using sw As New StreamWriter(path)
-            For i As Integer = 0 To CHANNELNUMBEL - 1
+            For i As Integer = 0 To CHANNELNUMBER - 1
                 For Each 列 As DataGridViewColumn In DataGridView1.Columns
                     If TypeOf 列 Is DataGridViewComboBoxColumn Then
                         sw.WriteLine(CType(列, DataGridViewComboBoxColumn).Items.IndexOf(DataGridView1(列.Index, i).Value))
@@ -61,7 +61,7 @@ Partial Public Class Form1
     Public Sub ReadLine_Text(ByVal path As String)
         Dim 索引 As Integer
         Using sr As New StreamReader(path)
-            For i As Integer = 0 To CHANNELNUMBEL - 1
+            For i As Integer = 0 To CHANNELNUMBER - 1
                 For Each 列 As DataGridViewColumn In DataGridView1.Columns
                     If TypeOf 列 Is DataGridViewComboBoxColumn Then
                         索引 = sr.ReadLine()
@@ -91,7 +91,7 @@ Partial Public Class Form1
     End Sub
 
     Private Sub 新建NToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 新建NToolStripMenuItem.Click, ToolStripButton1.Click
-        For i As Integer = 0 To CHANNELNUMBEL - 1
+        For i As Integer = 0 To CHANNELNUMBER - 1
             Channel_Nop(i)
         Next
         Type_Option_Reset()

@@ -93,11 +93,11 @@ Partial Public Class Form1
 
 				' Empty cells are skipped. The first out-of-range receive frequency sends every
 				' channel through Channel_Nop and ends the scan.
-				For i = 0 To CHANNELNUMBEL - 1
+				For i = 0 To CHANNELNUMBER - 1
 					If "" <> DataGridView1.Item("Column接收频率", i).Value Then
 						dblTmp = DataGridView1.Item("Column接收频率", i).Value * 100000
 						If dblTmp > MaxFreq Or dblTmp < MinFreq Then
-							For j As Int32 = 0 To CHANNELNUMBEL - 1
+							For j As Int32 = 0 To CHANNELNUMBER - 1
 								Channel_Nop(j)
 							Next
 							Return

@@ -9,19 +9,19 @@ Partial Public Class Form1
 #Region "串口通信"
     ''' <summary>
     ''' 开始一次读频(82)或写频(87): 从 page, address 起, 每帧 RSR232ByteJS 个字节。
-    ''' 串口打不开时置 F_COM_TrueOrFlase, 提示后什么都不启动。
+    ''' 串口打不开时置 F_COM_TrueOrFalse, 提示后什么都不启动。
     ''' </summary>
     Public Sub RSR232_Start(ByVal com As Byte, ByVal page As Byte, ByVal address As Byte)
         RSR232Com = com
         RSR232Page = page
         RSR232Add = address
-        RSR232Stact = 0
+        RSR232State = 0
         Rsr232Received_JS = 0
-        JianDouValue = 0
+        ProgressValue = 0
         Time_Count = 0
         RSR232Time = RSR232_DELAY
         F_RSR232_End = False
-        F_COM_TrueOrFlase = False
+        F_COM_TrueOrFalse = False
         COM_Count = 0
         COM_SelectIndex = COMToolStripMenuItem.ComboBox.SelectedIndex
 
@@ -29,7 +29,7 @@ Partial Public Class Form1
             SerialPort1.PortName = COMToolStripMenuItem.ComboBox.Text
             SerialPort1.Open()
         Catch ex As Exception
-            F_COM_TrueOrFlase = True
+            F_COM_TrueOrFalse = True
             Select Case Language
                 Case "en"
                     MsgBox("The serial port can't be opened, please check the port and try again!!!", MsgBoxStyle.Exclamation, Type)
@@ -45,7 +45,7 @@ Partial Public Class Form1
         接收线程.IsBackground = True
         接收线程.Start()
         Timer1.Enabled = True
-        rsr232_Send_Fist()
+        rsr232_Send_First()
     End Sub
 
     ''' <summary>
@@ -73,17 +73,17 @@ Partial Public Class Form1
     ''' 发送当前页和地址的帧: 读频 4 字节 82,页,地址,个数; 写频再跟上个数个数据。
     ''' 页和地址只在收到应答后才推进, 所以在状态 0 下这就是第一帧。Timer1 换到打不开的端口时不发。
     ''' </summary>
-    Public Sub rsr232_Send_Fist()
+    Public Sub rsr232_Send_First()
         Dim 长度 As Integer = 4
-        Rsr232SendBuffe(0) = RSR232Com
-        Rsr232SendBuffe(1) = RSR232Page
-        Rsr232SendBuffe(2) = RSR232Add
-        Rsr232SendBuffe(3) = RSR232ByteJS
+        Rsr232SendBuffer(0) = RSR232Com
+        Rsr232SendBuffer(1) = RSR232Page
+        Rsr232SendBuffer(2) = RSR232Add
+        Rsr232SendBuffer(3) = RSR232ByteJS
         If RSR232Com = 87 Then
-            Array.Copy(Channel_Data_Byte, RSR232Page * 256 + RSR232Add, Rsr232SendBuffe, 4, RSR232ByteJS)
+            Array.Copy(Channel_Data_Byte, RSR232Page * 256 + RSR232Add, Rsr232SendBuffer, 4, RSR232ByteJS)
             长度 += RSR232ByteJS
         End If
-        If SerialPort1.IsOpen Then SerialPort1.Write(Rsr232SendBuffe, 0, 长度)
+        If SerialPort1.IsOpen Then SerialPort1.Write(Rsr232SendBuffer, 0, 长度)
     End Sub
 
     ' 接收线程: 不阻塞在 Read 上(关串口叫不醒它), 只在有字节时读。Timer1 换端口时串口会关了再开, 其间的异常只是跳过。
@@ -108,30 +108,30 @@ Partial Public Class Form1
     ' 收一个字节。应答头是 命令,页,地址,个数; 读频应答后面还有个数个数据。头和最后发出的帧不同的应答整个丢掉。
     Private Sub RSR232_Received(ByVal 字节 As Byte)
         If Rsr232Received_JS = 0 And 字节 <> RSR232Com Then Exit Sub
-        Rsr232ReceivedBuffe(Rsr232Received_JS) = 字节
+        Rsr232ReceivedBuffer(Rsr232Received_JS) = 字节
         Rsr232Received_JS += 1
         If Rsr232Received_JS < 4 Then Exit Sub
-        If RSR232Com = 82 And Rsr232Received_JS < 4 + Rsr232ReceivedBuffe(3) Then Exit Sub
+        If RSR232Com = 82 And Rsr232Received_JS < 4 + Rsr232ReceivedBuffer(3) Then Exit Sub
         Rsr232Received_JS = 0
 
         For i As Integer = 0 To 3
-            If Rsr232ReceivedBuffe(i) <> Rsr232SendBuffe(i) Then Exit Sub
+            If Rsr232ReceivedBuffer(i) <> Rsr232SendBuffer(i) Then Exit Sub
         Next
 
         Dim 地址 As Integer = RSR232Page * 256 + RSR232Add
         If RSR232Com = 82 Then
-            Array.Copy(Rsr232ReceivedBuffe, 4, Channel_Data_Byte, 地址, RSR232ByteJS)
+            Array.Copy(Rsr232ReceivedBuffer, 4, Channel_Data_Byte, 地址, RSR232ByteJS)
         End If
-        RSR232Stact = 2
+        RSR232State = 2
         RSR232Time = RSR232_DELAY
-        JianDouValue += RSR232ByteJS
+        ProgressValue += RSR232ByteJS
         地址 += RSR232ByteJS
         RSR232Page = 地址 \ 256
         RSR232Add = 地址 Mod 256
 
         ' 参数读频 32 字节, 参数写频 8 字节, 其余 1024 字节
-        If JianDouValue < If(F_Debugging, If(RSR232Com = 82, 32, 8), 1024) Then
-            rsr232_Send_Fist()
+        If ProgressValue < If(F_Debugging, If(RSR232Com = 82, 32, 8), 1024) Then
+            rsr232_Send_First()
         ElseIf RSR232Com = 82 Then
             ' 读完: Timer1 收尾并把数据填到界面
             F_RSR232_End = True
@@ -204,7 +204,7 @@ Partial Public Class Form1
         Dim 位置 As Integer
         Dim 文本 As String
 
-        For AA As Integer = 0 To CHANNELNUMBEL - 1
+        For AA As Integer = 0 To CHANNELNUMBER - 1
             位置 = (AA + 1) * &H10
             If "" = DataGridView1.Item("Column接收频率", AA).Value And "" = DataGridView1.Item("Column发射频率", AA).Value Then
                 ' 空信道整条写 FF

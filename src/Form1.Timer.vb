@@ -8,7 +8,7 @@ Partial Public Class Form1
     Dim MaxFreq As Double = 47098750
     Dim MinFreq As Double = 40000000
 
-    Dim CHANNELNUMBEL As Integer = 16
+    Dim CHANNELNUMBER As Integer = 16
     Public F_Freq As Boolean = True
 
     Dim Bit0 As Byte = &H1
@@ -42,8 +42,8 @@ Partial Public Class Form1
             Select Case RSR232Com
                 ' 82 is the read transfer (读频提示框) and 87 is the write transfer (写频提示框).
                 Case 82
-                    读频提示框.ProgressBar读频.Value = JianDouValue
-                    读频提示框.Label1.Text = "Byte:    " & String.Format("{0:D4}", JianDouValue)
+                    读频提示框.ProgressBar读频.Value = ProgressValue
+                    读频提示框.Label1.Text = "Byte:    " & String.Format("{0:D4}", ProgressValue)
 
                     RSR232_OverTime_Exit()
 
@@ -77,8 +77,8 @@ Partial Public Class Form1
                         TextBox390电调电压.Text = ((Channel_Data_Byte(1001) * 20 * 5) / &H100) + ((Channel_Data_Byte(1003) * 5) / &H100)
                     Else
                         ' The 16 channels here match the 16 records read by offset below. Changing
-                        ' CHANNELNUMBEL without the record layout misreads bytes.
-                        For AA As Integer = 0 To CHANNELNUMBEL - 1
+                        ' CHANNELNUMBER without the record layout misreads bytes.
+                        For AA As Integer = 0 To CHANNELNUMBER - 1
                             DataGridView1.Item("Column接收频率", AA).Value = Channel_Freq(AA, 0)
                             DataGridView1.Item("Column发射频率", AA).Value = Channel_Freq(AA, 4)
 
@@ -273,8 +273,8 @@ Partial Public Class Form1
                         End Try
                     End If
                 Case 87
-                    写频提示框.ProgressBar写频.Value = JianDouValue
-                    写频提示框.Label1.Text = "Byte:    " & String.Format("{0:D4}", JianDouValue)
+                    写频提示框.ProgressBar写频.Value = ProgressValue
+                    写频提示框.Label1.Text = "Byte:    " & String.Format("{0:D4}", ProgressValue)
             End Select
         Else
             If 0 = RSR232Time Then
@@ -319,25 +319,25 @@ Partial Public Class Form1
                         SerialPort1.Open()
                     Catch ex As Exception
                     End Try
-                    rsr232_Send_Fist()
+                    rsr232_Send_First()
                 End If
             Else
                 ' In state 0 the first frame is resent every 2 ticks, and in state 2 only progress
                 ' is updated. Other states do nothing here.
-                Select Case RSR232Stact
+                Select Case RSR232State
                     Case 0
                         If Time_Count >= 2 Then
                             Time_Count = 0
-                            rsr232_Send_Fist()
+                            rsr232_Send_First()
                         End If
                     Case 2
                         Select Case RSR232Com
                             Case 82
-                                读频提示框.ProgressBar读频.Value = JianDouValue
-                                读频提示框.Label1.Text = "Byte:    " & String.Format("{0:D4}", JianDouValue)
+                                读频提示框.ProgressBar读频.Value = ProgressValue
+                                读频提示框.Label1.Text = "Byte:    " & String.Format("{0:D4}", ProgressValue)
                             Case 87
-                                写频提示框.ProgressBar写频.Value = JianDouValue
-                                写频提示框.Label1.Text = "Byte:    " & String.Format("{0:D4}", JianDouValue)
+                                写频提示框.ProgressBar写频.Value = ProgressValue
+                                写频提示框.Label1.Text = "Byte:    " & String.Format("{0:D4}", ProgressValue)
                         End Select
                 End Select
             End If

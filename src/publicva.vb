@@ -3,7 +3,7 @@ Module publicva
 	Public Language As String = "en"  '语言种类
 	Public Type As String = "Dalritro"  '对话框标题
 	Public RSR232Time As Int32
-	Public F_COM_TrueOrFlase As Boolean = False '读写标签
+	Public F_COM_TrueOrFalse As Boolean = False '读写标签
 	Public F_RSR232_End As Boolean = False
 	Public F_None As Boolean = False
 
@@ -11,13 +11,13 @@ Module publicva
 
 	Public RSR232_BYTE As Byte = 8 '串口缓存点数
 	Public RSR232_DELAY As Int32 = 200 '串口延迟时间
-	Public RSR232Stact As Int32 = 0 '串口延迟计数
+	Public RSR232State As Int32 = 0 '串口状态
 	Public Rsr232Received_JS As Int32 = 1 '接收到字节的个数
 	''' <summary>
 	''' Bound 100 gives 101 bytes, indices 0–100.
 	''' </summary>
-	Public Rsr232ReceivedBuffe(100) As Byte '串口接收数据缓冲
-	Public Rsr232SendBuffe(100) As Byte '串口发送数据缓冲
+	Public Rsr232ReceivedBuffer(100) As Byte '串口接收数据缓冲
+	Public Rsr232SendBuffer(100) As Byte '串口发送数据缓冲
 	Public RSR232Page As Byte = 0 '页
 	Public RSR232Add As Byte = 0 '地址
 
@@ -31,7 +31,7 @@ Module publicva
 	Public RSR232Com As Byte
 
 	Public ChannelNo As Int32 = 0
-	Public JianDouValue As Int32 = 0
+	Public ProgressValue As Int32 = 0
 	''' <summary>
 	''' Indices 0–8200, matching the progress bars' designer Maximum of 8200.
 	''' </summary>

@@ -196,9 +196,9 @@ Public Class RadioTests
         dialog.Button2.PerformClick()
         Assert.That(f.SerialPort1.IsOpen, [Is].False)
         Assert.That(f.Timer1.Enabled, [Is].False)
-        Dim count = publicva.JianDouValue
+        Dim count = publicva.ProgressValue
         Pump(Function() False, 1)
-        Assert.That(publicva.JianDouValue, [Is].EqualTo(count))
+        Assert.That(publicva.ProgressValue, [Is].EqualTo(count))
         Assert.That(publicva.F_RSR232_End, [Is].False)
     End Sub
 
