@@ -1,10 +1,6 @@
 Partial Public Class Form1
     Inherits Form
 
-#Disable Warning IDE1006 ' 命名样式
-
-#Enable Warning IDE1006 ' 命名样式
-
 
     ''' <summary>
     ''' 窗体卸载动画
@@ -44,14 +40,12 @@ Partial Public Class Form1
     Private Sub Form1_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ' The grid row count fixes how many channels the table holds.
         Me.DataGridView1.RowCount = CHANNELNUMBER
-        Dim language As String
 
-        language = publicva.Language
-        If language = "zh-CHS" Then
+        If publicva.Language = "zh-CHS" Then
             Me.DataGridView1.TopLeftHeaderCell.Value = "信道"
-        ElseIf language = "en" Then
+        ElseIf publicva.Language = "en" Then
             Me.DataGridView1.TopLeftHeaderCell.Value = "CH"
-        ElseIf language = "zh-CHT" Then
+        ElseIf publicva.Language = "zh-CHT" Then
             Me.DataGridView1.TopLeftHeaderCell.Value = "信道"
         End If
 
@@ -115,8 +109,6 @@ Partial Public Class Form1
             ' the cell and leaves F_Freq False for CellEndEdit.
             RX_or_TX = DataGridView1(Rx_or_Tx_freq, rowNumber).Value
         Catch ex As Exception
-            Dim Language As String
-            Language = publicva.Language
             If Language = "en" Then
                 MsgBox("In the receiving frequency and transmitting frequency enter multiple 5K and 6.25K, and between the maximum and minimum", vbExclamation, publicva.Type)
             ElseIf Language = "zh-CHS" Then
@@ -167,8 +159,6 @@ Partial Public Class Form1
             ' "145.68750".
             DataGridView1(Rx_or_Tx_freq, rowNumber).Value = RXorTX_Int.ToString().Substring(0, 3) & "." & RXorTX_Int.ToString().Substring(3, 5)
         Else
-            Dim Language As String
-            Language = publicva.Language
             If Language = "en" Then
                 MsgBox("In the receiving frequency and transmitting frequency enter multiple 5K and 6.25K, and between the maximum and minimum", vbExclamation, publicva.Type)
             ElseIf Language = "zh-CHS" Then
@@ -288,8 +278,7 @@ Partial Public Class Form1
                         Channel_CLR()
                     End If
                 Else
-                    If F_Freq = True Then
-                    Else
+                    If Not F_Freq Then
                         Channel_CLR()
                     End If
                 End If
@@ -381,9 +370,7 @@ Partial Public Class Form1
     Private Sub DataGridView1_EditingControlShowing(sender As Object, e As DataGridViewEditingControlShowingEventArgs) Handles DataGridView1.EditingControlShowing
         ' Only the two frequency columns use text boxes, so the cast holds only there.
         If (DataGridView1.CurrentCell.ColumnIndex < 2) Then
-            Dim tb As New DataGridViewTextBoxEditingControl
-            tb = DirectCast(e.Control, DataGridViewTextBoxEditingControl)
-            tb = DirectCast(e.Control, DataGridViewTextBoxEditingControl)
+            Dim tb As DataGridViewTextBoxEditingControl = DirectCast(e.Control, DataGridViewTextBoxEditingControl)
             ' The grid reuses its editing control, so the handler is removed before it is added again.
             RemoveHandler tb.KeyPress, AddressOf Cells_KeyPress
             AddHandler tb.KeyPress, AddressOf Cells_KeyPress
@@ -455,7 +442,7 @@ Partial Public Class Form1
         ToolStripStatusLabel端口.Text = COMToolStripMenuItem.ComboBox.Text
         ' SerialPort throws if PortName is changed while the port is open, or set to an empty name
         ' (no port listed).
-        If "" <> COMToolStripMenuItem.ComboBox.Text Then SerialPort1.PortName = COMToolStripMenuItem.ComboBox.Text.ToString
+        If "" <> COMToolStripMenuItem.ComboBox.Text Then SerialPort1.PortName = COMToolStripMenuItem.ComboBox.Text
     End Sub
 
 #Region "分组框架绘制"

@@ -114,12 +114,8 @@ Partial Public Class Form1
 		Private Sub ResetToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ResetToolStripMenuItem.Click
 
 
-			Dim filePath As String
-
 			' The factory file is looked up in the executable's own folder.
-			filePath = Application.StartupPath & "\Default Factory.dac"
-
-			ReadLine_Text(filePath)
+			ReadLine_Text(Application.StartupPath & "\Default Factory.dac")
 
 
 		End Sub

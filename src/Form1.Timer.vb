@@ -26,12 +26,12 @@ Partial Public Class Form1
     '*********************************************************************************************
     Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
         '接收超时
-        Dim A As Integer = Nothing
+        Dim A As Integer
 
         Dim TempB(16) As Byte
 
         Dim TempByte(4) As Byte
-        Dim TEMPFreq As Double = Nothing
+        Dim TEMPFreq As Double
 
         ' RSR232Time counts down one per tick to the port timeout, and Time_Count counts up for
         ' the resend interval.
@@ -152,9 +152,7 @@ Partial Public Class Form1
                         Try
                             ComboBox省电模式.SelectedIndex = (Channel_Data_Byte(928) And (Bit0 Or Bit1))
                             ComboBox脱网模式.SelectedIndex = ((Channel_Data_Byte(928) >> 2) And (Bit0 Or Bit1))
-                            ' Comparing with Nothing on a number compares with 0, so the box is
-                            ' checked when the bit is set.
-                            CheckBox报警并发PTTID.Checked = If((Channel_Data_Byte(928) And Bit4) = Nothing, False, True)
+                            CheckBox报警并发PTTID.Checked = (Channel_Data_Byte(928) And Bit4) <> 0
                             ComboBox可再键时间.SelectedIndex = Channel_Data_Byte(929)
                             ComboBoxTOT预报警时间.SelectedIndex = Channel_Data_Byte(930)
                             ' This stored value is 1-based. A 0 becomes -1, which clears the
@@ -178,9 +176,9 @@ Partial Public Class Form1
                         Catch ex As Exception
                         End Try
 
-                        CheckBox按键音.Checked = If((Channel_Data_Byte(960) And Bit0) = Nothing, False, True)
-                        CheckBox省电.Checked = If((Channel_Data_Byte(960) And Bit1) = Nothing, False, True)
-                        CheckBox扫描.Checked = If((Channel_Data_Byte(960) And Bit2) = Nothing, False, True)
+                        CheckBox按键音.Checked = (Channel_Data_Byte(960) And Bit0) <> 0
+                        CheckBox省电.Checked = (Channel_Data_Byte(960) And Bit1) <> 0
+                        CheckBox扫描.Checked = (Channel_Data_Byte(960) And Bit2) <> 0
 
                         ' This bit is inverted: set means unchecked.
                         If (Channel_Data_Byte(960) And Bit3) Then
@@ -231,9 +229,9 @@ Partial Public Class Form1
                             ComboBox尾音消除.SelectedIndex = (Channel_Data_Byte(965) And (Bit0 Or Bit1))
                             ComboBoxPTTID.SelectedIndex = ((Channel_Data_Byte(965) >> 2) And (Bit0 Or Bit1))
 
-                            CheckBox声控开关.Checked = If((Channel_Data_Byte(965) And Bit4) = Nothing, False, True)
+                            CheckBox声控开关.Checked = (Channel_Data_Byte(965) And Bit4) <> 0
                             ComboBox功率.SelectedIndex = ((Channel_Data_Byte(965) >> 5) And Bit0)
-                            CheckBox侧音.Checked = If((Channel_Data_Byte(965) And Bit6) = Nothing, False, True)
+                            CheckBox侧音.Checked = (Channel_Data_Byte(965) And Bit6) <> 0
 
                             ComboBox优先信道.SelectedIndex = Channel_Data_Byte(966)
 
@@ -303,13 +301,12 @@ Partial Public Class Form1
                     End If
                     COM_SelectIndex += 1
                     If COM_SelectIndex >= COMToolStripMenuItem.ComboBox.Items.Count Then
-                        ' Nothing assigned to an Integer is 0, so the port index wraps to the
-                        ' first entry.
-                        COM_SelectIndex = Nothing
+                        ' The port index wraps to the first entry.
+                        COM_SelectIndex = 0
                     End If
                     COMToolStripMenuItem.ComboBox.SelectedIndex = COM_SelectIndex
                     ToolStripStatusLabel端口.Text = COMToolStripMenuItem.ComboBox.Text
-                    SerialPort1.PortName = COMToolStripMenuItem.ComboBox.Text.ToString
+                    SerialPort1.PortName = COMToolStripMenuItem.ComboBox.Text
                     ' The timeout is reset before the next port opens, so this port gets the full
                     ' delay.
                     RSR232Time = RSR232_DELAY

@@ -21,7 +21,7 @@ Public Class 读频提示框
             Me.Opacity = alpha
             Me.Refresh()
             alpha = alpha - 0.1
-        Loop While alpha >= 0D
+        Loop While alpha >= 0
         e.Cancel = False
     End Sub
 
