@@ -9,7 +9,7 @@ Partial Public Class Form1
 #Region "串口通信"
     ''' <summary>
     ''' 开始一次读频(82)或写频(87): 从 page, address 起, 每帧 RSR232ByteJS 个字节。
-    ''' 串口打不开时置 F_COM_TrueOrFalse, 提示后什么都不启动。
+    ''' 串口打不开时置 F_COM_OpenFailed, 提示后什么都不启动。
     ''' </summary>
     Public Sub RSR232_Start(ByVal com As Byte, ByVal page As Byte, ByVal address As Byte)
         RSR232Com = com
@@ -21,7 +21,7 @@ Partial Public Class Form1
         Time_Count = 0
         RSR232Time = RSR232_DELAY
         F_RSR232_End = False
-        F_COM_TrueOrFalse = False
+        F_COM_OpenFailed = False
         COM_Count = 0
         COM_SelectIndex = COMToolStripMenuItem.ComboBox.SelectedIndex
 
@@ -29,7 +29,7 @@ Partial Public Class Form1
             SerialPort1.PortName = COMToolStripMenuItem.ComboBox.Text
             SerialPort1.Open()
         Catch ex As Exception
-            F_COM_TrueOrFalse = True
+            F_COM_OpenFailed = True
             Select Case Language
                 Case "en"
                     MsgBox("The serial port can't be opened, please check the port and try again!!!", MsgBoxStyle.Exclamation, Type)

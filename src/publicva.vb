@@ -3,7 +3,7 @@ Module publicva
 	Public Language As String = "en"  '语言种类
 	Public Type As String = "Dalritro"  '对话框标题
 	Public RSR232Time As Int32
-	Public F_COM_TrueOrFalse As Boolean = False '读写标签
+	Public F_COM_OpenFailed As Boolean = False '串口打不开
 	Public F_RSR232_End As Boolean = False
 	Public F_None As Boolean = False
 

@@ -61,7 +61,7 @@ Public Class 写频提示框
 
         ' If the flag is set after the start, the dialog closes at once. Otherwise Button1 stays
         ' disabled until Button2 re-enables it.
-        If F_COM_TrueOrFalse Then
+        If F_COM_OpenFailed Then
             Me.Close()
         Else
             Button1.Enabled = False
